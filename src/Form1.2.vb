@@ -104,7 +104,7 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Reveals a cell. x and y are shared fields. Each neighbour step below moves them, calls
+    ''' Reveals a cell. a and b are shared fields. Each neighbour step below moves them, calls
     ''' CheckBommen, writes the count and moves them back, so every offset stays relative to the
     ''' clicked cell.
     ''' </summary>
@@ -133,164 +133,164 @@ Partial Public Class Form1
             Else
                 ' Button names have the form ButtonAB. "Button" is six characters, so characters 7
                 ' and 8 are the two digits, and the +1 turns them into the 1-based array index.
-                ' For example, Button37 gives x = 4, y = 8, matching the mapping in
+                ' For example, Button37 gives a = 4, b = 8, matching the mapping in
                 ' MineSweeper_Load.
-                x = CInt(Mid(sender.name.ToString, 7, 1)) + 1
-                y = CInt(Mid(sender.name.ToString, 8, 1)) + 1
+                a = CInt(Mid(sender.name.ToString, 7, 1)) + 1
+                b = CInt(Mid(sender.name.ToString, 8, 1)) + 1
                 CheckBommen()
                 ' A black fore colour marks a revealed cell. The neighbour tests below only open
                 ' cells still shown in white.
-                Speelveld(x, y).forecolor = Color.Black
-                Speelveld(x, y).text = BommenTeller
+                Speelveld(a, b).forecolor = Color.Black
+                Speelveld(a, b).text = BommenTeller
 
                 ' Only a cell with no bombs around it opens its eight neighbours. A neighbour that
                 ' is itself zero goes one level further through TweeControle.
                 If (BommenTeller = 0) Then
                     ' At the grid edge the neighbour index becomes 0 or 10. This test only skips
                     ' such a neighbour when that slot exists in the array and holds no button.
-                    If (Not (IsNothing(Speelveld(x, y - 1)))) Then
+                    If (Not (IsNothing(Speelveld(a, b - 1)))) Then
                         ' A white fore colour means the cell is neither revealed (black) nor
                         ' flagged (green), so no cell is opened twice.
-                        If (Speelveld(x, y - 1).forecolor = Color.White) Then
-                            x = x
-                            y = y - 1
+                        If (Speelveld(a, b - 1).forecolor = Color.White) Then
+                            a = a
+                            b = b - 1
                             CheckBommen()
-                            Speelveld(x, y).text = BommenTeller
-                            Speelveld(x, y).forecolor = Color.Black
+                            Speelveld(a, b).text = BommenTeller
+                            Speelveld(a, b).forecolor = Color.Black
 
                             ' The text was just set from BommenTeller, so this late-bound
                             ' comparison with 0 repeats the zero test for the neighbour.
-                            If (Speelveld(x, y).text = 0) Then
+                            If (Speelveld(a, b).text = 0) Then
                                 TweeControle()
                             End If
 
                             ' Moves back to the clicked cell so the next neighbour offset is taken
                             ' from it again.
-                            x = x
-                            y = y + 1
+                            a = a
+                            b = b + 1
                         End If
                     End If
 
-                    If (Not (IsNothing(Speelveld(x, y + 1)))) Then
-                        If (Speelveld(x, y + 1).forecolor = Color.White) Then
-                            x = x
-                            y = y + 1
+                    If (Not (IsNothing(Speelveld(a, b + 1)))) Then
+                        If (Speelveld(a, b + 1).forecolor = Color.White) Then
+                            a = a
+                            b = b + 1
                             CheckBommen()
-                            Speelveld(x, y).text = BommenTeller
-                            Speelveld(x, y).forecolor = Color.Black
+                            Speelveld(a, b).text = BommenTeller
+                            Speelveld(a, b).forecolor = Color.Black
 
-                            If (Speelveld(x, y).text = 0) Then
+                            If (Speelveld(a, b).text = 0) Then
                                 TweeControle()
                             End If
 
-                            x = x
-                            y = y - 1
+                            a = a
+                            b = b - 1
                         End If
                     End If
 
-                    If (Not (IsNothing(Speelveld(x - 1, y)))) Then
-                        If (Speelveld(x - 1, y).forecolor = Color.White) Then
-                            x = x - 1
-                            y = y
+                    If (Not (IsNothing(Speelveld(a - 1, b)))) Then
+                        If (Speelveld(a - 1, b).forecolor = Color.White) Then
+                            a = a - 1
+                            b = b
                             CheckBommen()
-                            Speelveld(x, y).text = BommenTeller
-                            Speelveld(x, y).forecolor = Color.Black
+                            Speelveld(a, b).text = BommenTeller
+                            Speelveld(a, b).forecolor = Color.Black
 
-                            If (Speelveld(x, y).text = 0) Then
+                            If (Speelveld(a, b).text = 0) Then
                                 TweeControle()
                             End If
 
-                            x = x + 1
-                            y = y
+                            a = a + 1
+                            b = b
                         End If
                     End If
 
-                    If (Not (IsNothing(Speelveld(x + 1, y)))) Then
-                        If (Speelveld(x + 1, y).forecolor = Color.White) Then
-                            x = x + 1
-                            y = y
+                    If (Not (IsNothing(Speelveld(a + 1, b)))) Then
+                        If (Speelveld(a + 1, b).forecolor = Color.White) Then
+                            a = a + 1
+                            b = b
                             CheckBommen()
-                            Speelveld(x, y).text = BommenTeller
-                            Speelveld(x, y).forecolor = Color.Black
+                            Speelveld(a, b).text = BommenTeller
+                            Speelveld(a, b).forecolor = Color.Black
 
-                            If (Speelveld(x, y).text = 0) Then
+                            If (Speelveld(a, b).text = 0) Then
                                 TweeControle()
                             End If
 
-                            x = x - 1
-                            y = y
+                            a = a - 1
+                            b = b
                         End If
                     End If
 
-                    If (Not (IsNothing(Speelveld(x - 1, y - 1)))) Then
-                        If (Speelveld(x - 1, y - 1).forecolor = Color.White) Then
-                            x = x - 1
-                            y = y - 1
+                    If (Not (IsNothing(Speelveld(a - 1, b - 1)))) Then
+                        If (Speelveld(a - 1, b - 1).forecolor = Color.White) Then
+                            a = a - 1
+                            b = b - 1
                             CheckBommen()
-                            Speelveld(x, y).text = BommenTeller
-                            Speelveld(x, y).forecolor = Color.Black
+                            Speelveld(a, b).text = BommenTeller
+                            Speelveld(a, b).forecolor = Color.Black
 
-                            If (Speelveld(x, y).text = 0) Then
+                            If (Speelveld(a, b).text = 0) Then
                                 TweeControle()
                             End If
 
-                            x = x + 1
-                            y = y + 1
+                            a = a + 1
+                            b = b + 1
                         End If
 
                     End If
 
-                    If (Not (IsNothing(Speelveld(x - 1, y + 1)))) Then
-                        If (Speelveld(x - 1, y + 1).forecolor = Color.White) Then
-                            x = x - 1
-                            y = y + 1
+                    If (Not (IsNothing(Speelveld(a - 1, b + 1)))) Then
+                        If (Speelveld(a - 1, b + 1).forecolor = Color.White) Then
+                            a = a - 1
+                            b = b + 1
                             CheckBommen()
-                            Speelveld(x, y).text = BommenTeller
-                            Speelveld(x, y).forecolor = Color.Black
+                            Speelveld(a, b).text = BommenTeller
+                            Speelveld(a, b).forecolor = Color.Black
 
-                            If (Speelveld(x, y).text = 0) Then
+                            If (Speelveld(a, b).text = 0) Then
                                 TweeControle()
                             End If
 
-                            x = x + 1
-                            y = y - 1
+                            a = a + 1
+                            b = b - 1
 
                         End If
                     End If
 
-                    If (Not (IsNothing(Speelveld(x + 1, y - 1)))) Then
+                    If (Not (IsNothing(Speelveld(a + 1, b - 1)))) Then
 
-                        If (Speelveld(x + 1, y - 1).forecolor = Color.White) Then
-                            x = x + 1
-                            y = y - 1
+                        If (Speelveld(a + 1, b - 1).forecolor = Color.White) Then
+                            a = a + 1
+                            b = b - 1
                             CheckBommen()
-                            Speelveld(x, y).text = BommenTeller
-                            Speelveld(x, y).forecolor = Color.Black
+                            Speelveld(a, b).text = BommenTeller
+                            Speelveld(a, b).forecolor = Color.Black
 
-                            If (Speelveld(x, y).text = 0) Then
+                            If (Speelveld(a, b).text = 0) Then
                                 TweeControle()
                             End If
 
-                            x = x - 1
-                            y = y + 1
+                            a = a - 1
+                            b = b + 1
                         End If
                     End If
 
-                    If (Not (IsNothing(Speelveld(x + 1, y + 1)))) Then
+                    If (Not (IsNothing(Speelveld(a + 1, b + 1)))) Then
 
-                        If (Speelveld(x + 1, y + 1).forecolor = Color.White) Then
-                            x = x + 1
-                            y = y + 1
+                        If (Speelveld(a + 1, b + 1).forecolor = Color.White) Then
+                            a = a + 1
+                            b = b + 1
                             CheckBommen()
-                            Speelveld(x, y).text = BommenTeller
-                            Speelveld(x, y).forecolor = Color.Black
+                            Speelveld(a, b).text = BommenTeller
+                            Speelveld(a, b).forecolor = Color.Black
 
-                            If (Speelveld(x, y).text = 0) Then
+                            If (Speelveld(a, b).text = 0) Then
                                 TweeControle()
                             End If
 
-                            x = x - 1
-                            y = y - 1
+                            a = a - 1
+                            b = b - 1
 
                         End If
                     End If
