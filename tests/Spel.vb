@@ -15,4 +15,17 @@ Friend Module Spel
         My.Forms.Form2.Button1.PerformClick()
     End Sub
 
+    Sub NieuwSpel()
+        Begin("Piet", "2")
+        My.Forms.Form1.Button1.PerformClick()
+    End Sub
+
+    Function Cellen() As List(Of Button)
+        Return My.Forms.Form1.Panel1.Controls.OfType(Of Button)().ToList()
+    End Function
+
+    Function Bommen() As List(Of Button)
+        Return Cellen().Where(Function(Cel) Cel.Text = "B").ToList()
+    End Function
+
 End Module
