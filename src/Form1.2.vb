@@ -303,7 +303,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' A right click toggles a flag. AantalBommen is the number of flags still available, shown in
-    ''' Label2. GoedTeller counts flags placed on cells whose text is "B".
+    ''' Label2. GoedTeller counts the flags that stand on cells whose text is "B".
     ''' </summary>
     Private Sub Button00_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
         Button00.MouseDown, Button10.MouseDown, Button20.MouseDown, Button01.MouseDown, Button11.MouseDown, _
@@ -333,6 +333,7 @@ Partial Public Class Form1
                 sender.forecolor = Color.White
                 AantalBommen = AantalBommen + 1
                 Label2.Text = AantalBommen
+                If sender.text = "B" Then GoedTeller = GoedTeller - 1
             Else
                 ' A flag is only placed while flags remain and only on a cell still shown in
                 ' white, so revealed or already flagged cells are left alone.

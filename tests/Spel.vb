@@ -28,4 +28,14 @@ Friend Module Spel
         Return Cellen().Where(Function(Cel) Cel.Text = "B").ToList()
     End Function
 
+    Function Verborgen() As List(Of Button)
+        Return Cellen().Where(Function(Cel) Cel.Text <> "B" And Cel.ForeColor = Color.White).ToList()
+    End Function
+
+    ''' <summary>A right click, raised through the button itself so that its MouseDown handler runs.</summary>
+    Sub RechtsKlik(Cel As Button)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(Cel, {New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)})
+    End Sub
+
 End Module
