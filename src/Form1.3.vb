@@ -32,8 +32,8 @@ Partial Public Class Form1
 
         If Seconde = 0 And Minuut > 0 Then
             Minuut -= 1
-            ' The rollover sets 60, not 59. For example, 2:00 ticks to 1:60.
-            Seconde = 60
+            ' The rollover sets 59, so a minute lasts sixty ticks. For example, 2:00 ticks to 1:59.
+            Seconde = 59
         End If
         ' There is no zero padding, so five seconds shows as 1:5.
         Label1.Text = Minuut & ":" & Seconde
@@ -46,10 +46,10 @@ Partial Public Class Form1
 
     Private Sub BommenGenereren()
         For i = 1 To 10
-            ' Rnd gives 0 up to below 1, so this spans 1 to below 9. CInt then rounds to 1..9,
-            ' giving the edge values about half the chance of the others.
-            Dim x As Integer = CInt(Rnd() * 8 + 1)
-            Dim y As Integer = CInt(Rnd() * 8 + 1)
+            ' Rnd gives 0 up to below 1, so this spans 1 to below 10. Int then cuts it to 1..9,
+            ' giving each value the same chance.
+            Dim x As Integer = Int(Rnd() * 9 + 1)
+            Dim y As Integer = Int(Rnd() * 9 + 1)
             If Speelveld(x, y).text = "B" Then
                 ' A repeat square steps the loop back, so exactly ten distinct bombs are placed.
                 i -= 1

@@ -5,8 +5,8 @@ Public Class TijdTests
         NieuwSpel("1")
 
         Tik(1)
-        Assert.Equal("0:60", My.Forms.Form1.Label1.Text)
-        Tik(55)
+        Assert.Equal("0:59", My.Forms.Form1.Label1.Text)
+        Tik(54)
         Assert.Equal("0:5", My.Forms.Form1.Label1.Text)
         Tik(4)
         Assert.True(My.Forms.Form1.Timer1.Enabled)
