@@ -305,7 +305,7 @@ Partial Public Class Form1
     ''' A right click toggles a flag. AantalBommen is the number of flags still available, shown in
     ''' Label2. GoedTeller counts the flags that stand on cells whose text is "B".
     ''' </summary>
-    Private Sub Button00_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
+    Private Sub Speelveld_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _
         Button00.MouseDown, Button10.MouseDown, Button20.MouseDown, Button01.MouseDown, Button11.MouseDown, _
         Button21.MouseDown, Button02.MouseDown, Button12.MouseDown, Button22.MouseDown, Button03.MouseDown,
         Button13.MouseDown, Button23.MouseDown, Button04.MouseDown, Button14.MouseDown, Button24.MouseDown, _
