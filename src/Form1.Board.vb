@@ -114,7 +114,7 @@ Partial Public Class Form1
         If IsNothing(Speelveld(a, b - 1)) = False Then
             ' White text marks a hidden square. Black marks a revealed one, so it is never counted
             ' again.
-            If CType(Speelveld(a, b - 1).forecolor, Color) = Color.White Then
+            If Speelveld(a, b - 1).forecolor = Color.White Then
                 a = a
                 ' CheckBommen reads the shared a and b, so they are moved onto the neighbour and
                 ' must be restored before the next neighbour is checked.
@@ -130,7 +130,7 @@ Partial Public Class Form1
 
         If IsNothing(Speelveld(a, b + 1)) = False Then
 
-            If CType(Speelveld(a, b + 1).forecolor, Color) = Color.White Then
+            If Speelveld(a, b + 1).forecolor = Color.White Then
                 a = a
                 b = b + 1
                 CheckBommen()
@@ -144,7 +144,7 @@ Partial Public Class Form1
 
         If IsNothing(Speelveld(a - 1, b)) = False Then
 
-            If CType(Speelveld(a - 1, b).forecolor, Color) = Color.White Then
+            If Speelveld(a - 1, b).forecolor = Color.White Then
                 a = a - 1
                 b = b
                 CheckBommen()
@@ -158,7 +158,7 @@ Partial Public Class Form1
 
         If IsNothing(Speelveld(a + 1, b)) = False Then
 
-            If CType(Speelveld(a + 1, b).forecolor, Color) = Color.White Then
+            If Speelveld(a + 1, b).forecolor = Color.White Then
                 a = a + 1
                 b = b
                 CheckBommen()
@@ -171,7 +171,7 @@ Partial Public Class Form1
 
         If IsNothing(Speelveld(a - 1, b - 1)) = False Then
 
-            If CType(Speelveld(a - 1, b - 1).forecolor, Color) = Color.White Then
+            If Speelveld(a - 1, b - 1).forecolor = Color.White Then
                 a = a - 1
                 b = b - 1
                 CheckBommen()
@@ -184,7 +184,7 @@ Partial Public Class Form1
 
         If IsNothing(Speelveld(a - 1, b + 1)) = False Then
 
-            If CType(Speelveld(a - 1, b + 1).forecolor, Color) = Color.White Then
+            If Speelveld(a - 1, b + 1).forecolor = Color.White Then
                 a = a - 1
                 b = b + 1
                 CheckBommen()
@@ -198,7 +198,7 @@ Partial Public Class Form1
 
         If IsNothing(Speelveld(a + 1, b - 1)) = False Then
 
-            If CType(Speelveld(a + 1, b - 1).forecolor, Color) = Color.White Then
+            If Speelveld(a + 1, b - 1).forecolor = Color.White Then
                 a = a + 1
                 b = b - 1
                 CheckBommen()
@@ -211,7 +211,7 @@ Partial Public Class Form1
 
         If IsNothing(Speelveld(a + 1, b + 1)) = False Then
 
-            If CType(Speelveld(a + 1, b + 1).forecolor, Color) = Color.White Then
+            If Speelveld(a + 1, b + 1).forecolor = Color.White Then
                 a = a + 1
                 b = b + 1
                 CheckBommen()

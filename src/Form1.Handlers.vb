@@ -135,8 +135,8 @@ Partial Public Class Form1
                 ' and 8 are the two digits, and the +1 turns them into the 1-based array index.
                 ' For example, Button37 gives a = 4, b = 8, matching the mapping in
                 ' MineSweeper_Load.
-                a = CInt(Mid(sender.name.ToString, 7, 1)) + 1
-                b = CInt(Mid(sender.name.ToString, 8, 1)) + 1
+                a = CInt(Mid(sender.name, 7, 1)) + 1
+                b = CInt(Mid(sender.name, 8, 1)) + 1
                 CheckBommen()
                 ' A black fore colour marks a revealed cell. The neighbour tests below only open
                 ' cells still shown in white.
