@@ -26,15 +26,16 @@ Partial Public Class Form1
 
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If Seconde = 0 And Minuut > 0 Then
+            Minuut -= 1
+            ' The rollover comes on the tick after m:0 and sets 60, so a minute lasts sixty ticks.
+            ' For example, 2:0 ticks to 1:59 and 1:0 to 0:59.
+            Seconde = 60
+        End If
         ' Bumping zero to one stops the countdown from going below zero.
         If Seconde = 0 Then Seconde += 1
         Seconde -= 1
 
-        If Seconde = 0 And Minuut > 0 Then
-            Minuut -= 1
-            ' The rollover sets 59, so a minute lasts sixty ticks. For example, 2:00 ticks to 1:59.
-            Seconde = 59
-        End If
         ' There is no zero padding, so five seconds shows as 1:5.
         Label1.Text = Minuut & ":" & Seconde
         If Minuut = 0 And Seconde = 0 Then
